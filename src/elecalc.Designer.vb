@@ -251,7 +251,7 @@ Partial Class elecalc
         Me.antans_l.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.antans_l.Location = New System.Drawing.Point(39, 183)
         Me.antans_l.Name = "antans_l"
-        Me.antans_l.Size = New System.Drawing.Size(157, 13)
+        Me.antans_l.Size = New System.Drawing.Size(157, 16)
         Me.antans_l.TabIndex = 10
         Me.antans_l.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
