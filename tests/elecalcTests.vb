@@ -1,6 +1,3 @@
-Imports Xunit
-Imports System.Windows.Forms
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 '画面の操作を通して各計算を確かめる
@@ -29,7 +26,7 @@ Public Class elecalcTests
         Using f As New elecalc
             f.Show()
             Assert.Equal("電子計算集", f.Text)
-            Assert.Equal({"LED", "波長（アンテナ長）", "容量性リアクタンス"}, f.eletab.TabPages.Cast(Of TabPage).Select(Function(t) t.Text))
+            Assert.Equal({"LED", "波長（アンテナ長）", "容量性リアクタンス"}, f.eletab.TabPages.Cast(Of System.Windows.Forms.TabPage).Select(Function(t) t.Text))
             Assert.Equal({"THz", "GHz", "MHz", "kHz", "Hz"}, f.wavelenghtfreqselect_lb.Items.Cast(Of String))
             Assert.Equal({"1/1", "1/2", "1/4", "1/8"}, f.wavelenghtpartition_lb.Items.Cast(Of String))
             Assert.Equal({"m", "cm", "mm"}, f.antunit_lb.Items.Cast(Of String))
