@@ -1,7 +1,7 @@
 Public Class elecalc
     'アンテナ計算の関数
     Private Sub WaveLenghtAns()
-        If wavelenghtfreq_t.Text = "" Then Exit Sub
+        If Not IsNumeric(wavelenghtfreq_t.Text) Then Exit Sub
         Dim anstemp As Double
         Dim freqtemp As Double = Nothing
         '選ばれた周波数単位を依存
@@ -49,9 +49,10 @@ Public Class elecalc
 
     Private Sub led_b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles led_b.Click
         'LEDの抵抗の大きさを計算する
-        If ledpv_t.Text = "" Then Exit Sub
-        If ledvf_t.Text = "" Then Exit Sub
-        If ledma_t.Text = "" Then Exit Sub
+        If Not IsNumeric(ledpv_t.Text) Then Exit Sub
+        If Not IsNumeric(ledvf_t.Text) Then Exit Sub
+        If Not IsNumeric(ledma_t.Text) Then Exit Sub
+        If CDbl(ledma_t.Text) = 0 Then Exit Sub
         Dim lansnum As Long
         Dim voltdiff As Double
         voltdiff = CDbl(ledpv_t.Text) - CDbl(ledvf_t.Text)
@@ -82,8 +83,10 @@ Public Class elecalc
     End Sub
 
     Private Sub ra_b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ra_b.Click
-        If crhz_t.Text = "" Then Exit Sub
-        If crc_t.Text = "" Then Exit Sub
+        If Not IsNumeric(crhz_t.Text) Then Exit Sub
+        If Not IsNumeric(crc_t.Text) Then Exit Sub
+        If CDbl(crhz_t.Text) = 0 Or CDbl(crc_t.Text) = 0 Then Exit Sub
+        If crpv_t.Text <> "" And Not IsNumeric(crpv_t.Text) Then Exit Sub
         '容量性リアクタンス
         Dim crans As Long
         ' uF is divided by 1000000 for farads, and the Long rounds to whole ohms, e.g. 50 Hz and
@@ -104,7 +107,7 @@ Public Class elecalc
             crans_l.Text = crans & "Ω"
         End If
         '文字数が多いと表示がずれるので対策
-        trytmp = cransam
+        trytmp = Format(cransam, "F10")
         ' A leading "0" means under 1 A, so it is shown in mA; with no voltage the current stays 0
         ' and shows 0.00mA.
         If trytmp.First <> "0" Then

@@ -39,25 +39,29 @@ Public Class elecalcTests
     End Sub
 
     <Fact>
-    Public Sub Led_GivesSeriesResistor_AndKeepsItWhenAFieldIsEmpty()
+    Public Sub Led_GivesSeriesResistor_AndKeepsItWhenAFieldIsEmptyNotANumberOrTheCurrentIsZero()
         Using f As New elecalc
             f.Show()
             f.ledpv_t.Text = "5" : f.ledvf_t.Text = "2" : f.ledma_t.Text = "20"
             f.led_b.PerformClick()
             Assert.Equal("150Ω", f.ledans_l.Text)
-            f.ledvf_t.Text = ""
-            f.led_b.PerformClick()
-            Assert.Equal("150Ω", f.ledans_l.Text)
+            For Each input As String() In {({"", "20"}), ({"2V", "20"}), ({"2", "0"})}
+                f.ledvf_t.Text = input(0) : f.ledma_t.Text = input(1)
+                f.led_b.PerformClick()
+                Assert.Equal("150Ω", f.ledans_l.Text)
+            Next
         End Using
     End Sub
 
     <Fact>
-    Public Sub Wavelength_GivesAntennaLength_AndKeepsItWhenFrequencyIsEmpty()
+    Public Sub Wavelength_GivesAntennaLength_AndKeepsItWhenFrequencyIsEmptyOrNotANumber()
         Using f As New elecalc
             f.Show()
             Wavelength(f, "2.4", "GHz", "1/2", True, "mm")
             Assert.Equal("59.3339239791667", f.antans_l.Text)
             Wavelength(f, "", "MHz", "1/1", False, "m")
+            Assert.Equal("59.3339239791667", f.antans_l.Text)
+            Wavelength(f, "2.4GHz", "GHz", "1/2", True, "mm")
             Assert.Equal("59.3339239791667", f.antans_l.Text)
         End Using
     End Sub
@@ -74,7 +78,7 @@ Public Class elecalcTests
     End Sub
 
     <Fact>
-    Public Sub Reactance_GivesOhmsAndCurrent_AndKeepsThemWhenFrequencyOrCapacityIsEmpty()
+    Public Sub Reactance_GivesOhmsAndCurrent_AndKeepsThemWhenAFieldIsEmptyNotANumberOrFrequencyIsZero()
         Using f As New elecalc
             f.Show()
             Reactance(f, "100", "50", "10")
@@ -82,6 +86,9 @@ Public Class elecalcTests
             Assert.Equal("314.00mA", f.ampans_l.Text)
             Reactance(f, "100", "", "10")
             Reactance(f, "100", "60", "")
+            Reactance(f, "100", "60Hz", "10")
+            Reactance(f, "100V", "60", "10")
+            Reactance(f, "100", "0", "10")
             Assert.Equal("318Ω", f.crans_l.Text)
             Assert.Equal("314.00mA", f.ampans_l.Text)
         End Using
